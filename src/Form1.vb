@@ -21,13 +21,13 @@ Public Class Form1
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
 
         updater.checkinternet()
-        updater.checkversion("http://updates.example/mapcreator/NewVersion", "2.0.1.2")
+        updater.checkversion("https://updates.example/mapcreator/NewVersion", "2.0.1.2")
         If Not updater.updateavailable Then
             MsgBox("You have the latest version")
         End If
         If updater.updateavailable Then
             MsgBox("The program is now downloading the update, it will load automaticly.", MsgBoxStyle.Information)
-            updater.downloadupdate("http://updates.example/mapcreator/Map.ini-Creator-Setup.exe")
+            updater.downloadupdate("https://updates.example/mapcreator/Map.ini-Creator-Setup.exe")
             If updater.downloadsuccess Then
                 updater.runupdate()
             Else

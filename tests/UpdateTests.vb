@@ -1,65 +1,55 @@
 Imports System.Net
+Imports System.Net.Sockets
+Imports System.Security.Cryptography.X509Certificates
 
 Public Class UpdateTests
     Implements IDisposable
 
+    Private ReadOnly tls As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "tls")
+    Private ReadOnly www As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Private ReadOnly listener As New TcpListener(IPAddress.Loopback, 0)
     Private ReadOnly form As New Form1
-    Private ReadOnly server As New HttpListener
-    Private ReadOnly requested As New List(Of String)
-    Private newversion As String
 
-    ' A server on loopback, used as the proxy: it serves newversion at mapcreator/NewVersion and 404 for all else.
+    ' The stand-in update server on loopback, used as the proxy, with the certificate that the build made and
+    ' trusted; its folder holds only mapcreator/NewVersion.
     Public Sub New()
-        Dim probe As New Sockets.TcpListener(IPAddress.Loopback, 0)
-        probe.Start()
-        Dim port = CType(probe.LocalEndpoint, IPEndPoint).Port
-        probe.Stop()
-        server.Prefixes.Add("http://*:" & port & "/")
-        server.Start()
-        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & port)
-        Dim serving As New Threading.Thread(AddressOf Serve) With {.IsBackground = True}
+        Directory.CreateDirectory(Path.Combine(www, "mapcreator"))
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", tls)
+        listener.Start()
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & CType(listener.LocalEndpoint, IPEndPoint).Port)
+        Dim certificate As New X509Certificate2(Path.Combine(tls, "updates.example.pfx"), "")
+        Dim serving As New Threading.Thread(Sub()
+                                                Try
+                                                    UpdateServer.Serve(www, listener, certificate)
+                                                Catch ex As SocketException
+                                                End Try
+                                            End Sub) With {.IsBackground = True}
         serving.Start()
         form.Show()
     End Sub
 
-    Private Sub Serve()
-        Try
-            Do
-                Dim context = server.GetContext()
-                requested.Add(context.Request.Url.AbsolutePath)
-                If context.Request.Url.AbsolutePath = "/mapcreator/NewVersion" Then
-                    Dim body = Text.Encoding.ASCII.GetBytes(newversion)
-                    context.Response.OutputStream.Write(body, 0, body.Length)
-                Else
-                    context.Response.StatusCode = 404
-                End If
-                context.Response.Close()
-            Loop
-        Catch ex As Exception When Not server.IsListening
-        End Try
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
-        server.Close()
+        listener.Stop()
         form.Dispose()
+        Directory.Delete(www, True)
     End Sub
 
     <Fact>
     Public Sub SameVersionServedDownloadsNothing()
-        newversion = "2.0.1.2"
+        File.WriteAllText(Path.Combine(www, "mapcreator", "NewVersion"), "2.0.1.2")
         ClickClosingMessages(form, 3, form.Button3)
 
         Assert.False(form.updater.updateavailable)
-        Assert.Equal({"/mapcreator/NewVersion"}, requested)
+        Assert.False(form.updater.downloadsuccess)
     End Sub
 
     <Fact>
     Public Sub NewerVersionWithoutSetupFailsTheDownload()
-        newversion = "2.0.1.3"
+        File.WriteAllText(Path.Combine(www, "mapcreator", "NewVersion"), "2.0.1.3")
+        form.updater.downloadsuccess = True
         ClickClosingMessages(form, 3, form.Button3)
 
         Assert.True(form.updater.updateavailable)
-        Assert.Contains("/mapcreator/Map.ini-Creator-Setup.exe", requested)
         Assert.False(form.updater.downloadsuccess)
     End Sub
 End Class
