@@ -24,8 +24,9 @@ Public Module UpdateServer
                 Using tls As New SslStream(client.GetStream())
                     tls.AuthenticateAsServer(certificate)
                     Dim target = Path.Combine(folder, Uri.UnescapeDataString(ReadHead(tls).Split(" "c)(1)).TrimStart("/"c))
-                    Dim body = If(File.Exists(target), File.ReadAllBytes(target), New Byte() {})
-                    Dim head = Encoding.ASCII.GetBytes(If(File.Exists(target), "HTTP/1.1 200 OK", "HTTP/1.1 404 Not Found") & vbCrLf &
+                    Dim found = File.Exists(target)
+                    Dim body = If(found, File.ReadAllBytes(target), New Byte() {})
+                    Dim head = Encoding.ASCII.GetBytes(If(found, "HTTP/1.1 200 OK", "HTTP/1.1 404 Not Found") & vbCrLf &
                                                        "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
                     tls.Write(head, 0, head.Length)
                     tls.Write(body, 0, body.Length)
